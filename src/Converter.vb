@@ -35,6 +35,8 @@ Public Class Converter
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
+        MessageBox.Show(TxtFahrenheit.Text & " Fahrenheit is " & TxtCelcius.Text & " Celcius")
+
     End Sub
 
 End Class
