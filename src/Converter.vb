@@ -6,8 +6,9 @@ Public Class Converter
         Dim F As Double
         Dim C As Double
 
-        ' Implicit Text-to-Double conversion; empty or non-numeric input throws
-        ' InvalidCastException.
+        ' Implicit Text-to-Double conversion; empty or non-numeric input is
+        ' left unconverted.
+        If Not IsNumeric(TxtFahrenheit.Text) Then Exit Sub
         F = TxtFahrenheit.Text
         ' VB "/" always yields Double, so 5 / 9 isn't zero; 212 gives 100.
         C = (5 / 9) * (F - 32)
@@ -20,6 +21,7 @@ Public Class Converter
         Dim C As Double
         Dim F As Double
 
+        If Not IsNumeric(TxtCelcius.Text) Then Exit Sub
         C = TxtCelcius.Text
         ' 1.8 is 9/5; 100 gives 212.
         F = (1.8 * C) + 32

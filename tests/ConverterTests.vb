@@ -25,11 +25,15 @@ Public Class ConverterTests
     End Sub
 
     <Fact>
-    Public Sub EmptyBoxThrowsInvalidCast()
+    Public Sub EmptyOrNonNumericBoxIsLeftUnconverted()
 
         Using Form As New Converter
             Form.Show()
-            Assert.Throws(Of InvalidCastException)(Sub() Form.Button1.PerformClick())
+            Form.TxtCelcius.Text = "abc"
+            Form.Button1.PerformClick()
+            Form.Button2.PerformClick()
+            Assert.Equal("", Form.TxtFahrenheit.Text)
+            Assert.Equal("abc", Form.TxtCelcius.Text)
         End Using
 
     End Sub
